@@ -5,7 +5,7 @@ Public Class FrmconfautocensuraTests
         File.Delete(fileconfig)
     End Sub
 
-    Private Function ShowDialogForm() As Skat.frmconfautocensura
+    Private Function OpenDialog() As Skat.frmconfautocensura
         Dim dialog = Skat.My.MyProject.Forms.frmconfautocensura
         dialog.Show()
         Return dialog
@@ -24,7 +24,7 @@ Public Class FrmconfautocensuraTests
 
     <Fact>
     Public Sub FirstPasswordIsWrittenWithoutAskingForAnOldOne()
-        Dim dialog = ShowDialogForm()
+        Dim dialog = OpenDialog()
         Assert.False(dialog.txtsenhaantiga.Visible)
         Submit(dialog, "", "abc", "abc")
         Assert.Equal({"[Configuracoes]", "Senha=abc"}, File.ReadAllLines(fileconfig))
@@ -34,7 +34,7 @@ Public Class FrmconfautocensuraTests
     <Fact>
     Public Sub PasswordIsChangedWithTheOldOne()
         WritePassword("abc")
-        Dim dialog = ShowDialogForm()
+        Dim dialog = OpenDialog()
         Assert.True(dialog.txtsenhaantiga.Visible)
         Submit(dialog, "abc", "xyz", "xyz")
         Assert.Equal({"[Configuracoes]", "Senha=xyz"}, File.ReadAllLines(fileconfig))
@@ -43,7 +43,7 @@ Public Class FrmconfautocensuraTests
 
     <Fact>
     Public Sub RefusalsLeaveTheFileAsItWasAndTheDialogOpen()
-        Dim dialog = ShowDialogForm()
+        Dim dialog = OpenDialog()
         Submit(dialog, "", "", "")
         Assert.False(File.Exists(fileconfig))
         WritePassword("abc")

@@ -13,16 +13,17 @@ Friend Class frmconfautocensura
                     MsgBox("Você deve inserir uma nova senha.", MsgBoxStyle.Exclamation, "Controle Parental")
                 Else
                     fileconfig = My.Application.Info.DirectoryPath & "\config.ini"
-                    WriteINI("Configuracoes", "Senha", txtsenhaconfirma.Text, fileconfig)
+                    WriteINI("Configuracoes", "Senha", HashSenha(txtsenhaconfirma.Text), fileconfig)
                     MsgBox("Senha alterada com sucesso!", MsgBoxStyle.Information, "Controle Parental")
                     Me.Close()
                 End If
             Else
-                If txtsenhaantiga.Text = ReadINI("Configuracoes", "Senha", fileconfig) Then
+                Dim guardada As String = ReadINI("Configuracoes", "Senha", fileconfig)
+                If HashSenha(txtsenhaantiga.Text, guardada) = guardada Then
                     If txtnovasenha.Text = "" Then
                         MsgBox("Você deve inserir uma nova senha.", MsgBoxStyle.Exclamation, "Controle Parental")
                     Else
-                        WriteINI("Configuracoes", "Senha", txtsenhaconfirma.Text, fileconfig)
+                        WriteINI("Configuracoes", "Senha", HashSenha(txtsenhaconfirma.Text), fileconfig)
                         MsgBox("Senha alterada com sucesso!", MsgBoxStyle.Information, "Controle Parental")
                         Me.Close()
                     End If
@@ -56,5 +57,21 @@ Friend Class frmconfautocensura
 L0:
         Return False
 
+    End Function
+
+    ' The password is kept as a random salt and its PBKDF2 hash, "salt:hash". Given the stored value
+    ' guardada, its salt is used; a guardada with no salt is a password that earlier versions kept in
+    ' plain text, and senha is returned as it is to be compared with it.
+    Private Function HashSenha(ByVal senha As String, Optional ByVal guardada As String = "") As String
+        Dim salt(17) As Byte
+        RandomNumberGenerator.Create().GetBytes(salt)
+        Dim sal As String = Convert.ToBase64String(salt)
+        If guardada <> "" Then
+            If Mid(guardada, Len(sal) + 1, 1) <> ":" Then Return senha
+            sal = Mid(guardada, 1, Len(sal))
+        End If
+        Using pbkdf2 As New Rfc2898DeriveBytes(senha, System.Text.Encoding.UTF8.GetBytes(sal), 100000, HashAlgorithmName.SHA256)
+            Return sal & ":" & Convert.ToBase64String(pbkdf2.GetBytes(32))
+        End Using
     End Function
 End Class

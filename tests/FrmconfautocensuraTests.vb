@@ -26,8 +26,11 @@ Public Class FrmconfautocensuraTests
     Public Sub FirstPasswordIsWrittenWithoutAskingForAnOldOne()
         Dim dialog = OpenDialog()
         Assert.False(dialog.txtsenhaantiga.Visible)
-        Submit(dialog, "", "abc", "abc")
-        Assert.Equal({"[Configuracoes]", "Senha=abc"}, File.ReadAllLines(fileconfig))
+        Submit(dialog, "", "segredo", "segredo")
+        Dim lines = File.ReadAllLines(fileconfig)
+        Assert.Equal("[Configuracoes]", lines(0))
+        Assert.StartsWith("Senha=", lines(1))
+        Assert.DoesNotContain("segredo", lines(1))
         Assert.False(dialog.Visible)
     End Sub
 
@@ -36,8 +39,15 @@ Public Class FrmconfautocensuraTests
         WritePassword("abc")
         Dim dialog = OpenDialog()
         Assert.True(dialog.txtsenhaantiga.Visible)
+        Submit(dialog, "abc", "segredo", "segredo")
+        Dim hashed = File.ReadAllLines(fileconfig)
+        Assert.NotEqual("Senha=abc", hashed(1))
+        Assert.False(dialog.Visible)
+        dialog = OpenDialog()
         Submit(dialog, "abc", "xyz", "xyz")
-        Assert.Equal({"[Configuracoes]", "Senha=xyz"}, File.ReadAllLines(fileconfig))
+        Assert.Equal(hashed, File.ReadAllLines(fileconfig))
+        Submit(dialog, "segredo", "xyz", "xyz")
+        Assert.NotEqual(hashed, File.ReadAllLines(fileconfig))
         Assert.False(dialog.Visible)
     End Sub
 

@@ -6,13 +6,11 @@ Friend Class frmconfautocensura
 	
 	Private Sub cmdcensurar_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdcensurar.Click
         Dim fileconfig As String = My.Application.Info.DirectoryPath & "\config.ini"
-        Dim existe As Boolean = FileExists(fileconfig)
         If txtnovasenha.Text = txtsenhaconfirma.Text Then
-            If existe = False Then
+            If Not FileExists(fileconfig) Then
                 If txtnovasenha.Text = "" Then
                     MsgBox("Você deve inserir uma nova senha.", MsgBoxStyle.Exclamation, "Controle Parental")
                 Else
-                    fileconfig = My.Application.Info.DirectoryPath & "\config.ini"
                     WriteINI("Configuracoes", "Senha", HashSenha(txtsenhaconfirma.Text), fileconfig)
                     MsgBox("Senha alterada com sucesso!", MsgBoxStyle.Information, "Controle Parental")
                     Me.Close()
@@ -39,8 +37,7 @@ Friend Class frmconfautocensura
 	Private Sub frmconfautocensura_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Load
 		
 		Dim fileconfig As String = My.Application.Info.DirectoryPath & "\config.ini"
-		Dim existe As Boolean = FileExists(fileconfig)
-        If existe = False Then
+        If Not FileExists(fileconfig) Then
             Label1.Visible = False
             txtsenhaantiga.Visible = False
             lblaviso.Text = "A senha do Controle Parental ainda não foi definida. Crie abaixo uma senha para ativar o recurso."
